@@ -12,6 +12,7 @@ Namespace ASP
     <System.Runtime.CompilerServices.CompilerGlobalScope()>
     Public Class passwords_shared_provideaccessreason2_aspx
         Inherits Global.passwords_shared_provideaccessreason2
+        Implements System.Web.SessionState.IRequiresSessionState
 
         ''' <summary>
         ''' Shared by all instances of the page. The first constructor run reads the string resource
