@@ -93,7 +93,7 @@ Public Class BrowserTests
         Driver.FindElement(By.Id("Reason")).SendKeys("Audit")
         Driver.FindElement(By.Id("NextButton")).Click()
         Driver.SwitchTo().DefaultContent()
-        WaitFor(Function() Not CBool(Driver.ExecuteScript("return document.getElementById('popup') !== null;")))
+        WaitFor(Function() Not Shell().PopupOpen)
 
         Assert.Equal(("refreshPasswordsGrid", False), Shell())
     End Sub
@@ -104,15 +104,16 @@ Public Class BrowserTests
         Dim statuses = CType(Driver.ExecuteScript(
             "var s = {}; performance.getEntriesByType('resource').forEach(function (e) { s[new URL(e.name).pathname] = e.responseStatus; }); return s;"),
             IDictionary(Of String, Object))
-        Dim fit = CStr(Driver.ExecuteScript(
-            "var box = document.getElementById('outerPageContainer').getBoundingClientRect();" &
-            "return [Math.ceil(box.right), Math.ceil(box.bottom), document.documentElement.clientWidth, document.documentElement.clientHeight].join();"))
+        ' The content's extent and the frame's inner size, each as width x height.
+        Dim fit = CType(Driver.ExecuteScript(
+            "var box = document.getElementById('outerPageContainer').getBoundingClientRect(), view = document.documentElement;" &
+            "return [Math.ceil(box.right) + 'x' + Math.ceil(box.bottom), view.clientWidth + 'x' + view.clientHeight];"),
+            IReadOnlyList(Of Object))
 
         For Each file In {"/App_Themes/stylesheet-8000.css", "/App_JScript/jquery-1.9.1.min.js", "/App_JScript/cs_library-8000.min.js", "/images/black-alert-16.png"}
             Assert.Equal(200L, statuses(file))
         Next
-        Dim size = fit.Split(","c)
-        Assert.Equal(size(0) & "," & size(1), size(2) & "," & size(3))
+        Assert.Equal(fit(0), fit(1))
         ' The shell's own page and its icon are not the site's: their 404s are left out.
         Assert.Empty(Driver.Manage().Logs.GetLog(LogType.Browser).Where(
             Function(entry) entry.Level = LogLevel.Severe AndAlso
