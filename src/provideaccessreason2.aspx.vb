@@ -52,18 +52,16 @@ Public Class passwords_shared_provideaccessreason2
     Protected Sub NextButton_Click(sender As Object, e As EventArgs) Handles NextButton.Click
         Session("AccessReason") = Reason.Text
 
-        ' NavBackTo must be in the query string; if it is absent, the lookup gives Nothing and
-        ' ToString throws.
-        Dim NavBackTo As String = Request.QueryString("NavBackTo").ToString()
+        Dim NavBackTo As String = Request.QueryString("NavBackTo")
 
-        ' Any value other than these two leaves the user on this page.
+        ' Any value other than these two, or none, leaves the user on this page.
         Select Case NavBackTo
             Case "EditPassword"
                 ' The full incoming query string, NavBackTo included, is passed on after
                 ' ReasonProvided=True.
-                Response.Redirect("editpassword.aspx?ReasonProvided=True&" + Request.QueryString.ToString)
+                Response.Redirect("editpassword.aspx?ReasonProvided=True&" + Request.ServerVariables("QUERY_STRING"))
             Case "ViewHistory"
-                Response.Redirect("viewhistory.aspx?ReasonProvided=True&" + Request.QueryString.ToString)
+                Response.Redirect("viewhistory.aspx?ReasonProvided=True&" + Request.ServerVariables("QUERY_STRING"))
         End Select
     End Sub
 

@@ -67,16 +67,18 @@ Public Class PageTests
     <InlineData("EditPassword", "editpassword.aspx")>
     <InlineData("ViewHistory", "viewhistory.aspx")>
     Public Sub NextSendsTheUserOnWithTheIncomingQuery(navBackTo As String, target As String)
-        Dim query = "NavBackTo=" & navBackTo & "&PasswordListID=3&PasswordID=7"
+        Dim query = "NavBackTo=" & navBackTo & "&PasswordListID=3&PasswordID=7&Title=a%2Bb%26c"
         Dim response = ClickNext("?" & query, "Audit")
 
         Assert.Equal(HttpStatusCode.Found, response.StatusCode)
         Assert.Equal("/passwords/shared/" & target & "?ReasonProvided=True&" & query, response.Headers.Location.OriginalString)
     End Sub
 
-    <Fact>
-    Public Sub NextWithAnotherNavBackToLeavesTheUserOnThePage()
-        Dim response = ClickNext("?NavBackTo=PasswordList&ViewPassword=True", "Audit")
+    <Theory>
+    <InlineData("?NavBackTo=PasswordList&ViewPassword=True")>
+    <InlineData("?ViewPassword=True")>
+    Public Sub NextWithAnotherNavBackToOrNoneLeavesTheUserOnThePage(query As String)
+        Dim response = ClickNext(query, "Audit")
 
         Assert.Equal(HttpStatusCode.OK, response.StatusCode)
         Assert.Contains("<input type=""text"" value=""Audit"" maxlength=""100"" name=""Reason"" id=""Reason""", response.Content.ReadAsStringAsync().Result)
