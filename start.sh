@@ -22,7 +22,11 @@ http {
     access_log off;
     server {
         listen 127.0.0.1:$PORT;
-        root $PWD/src;
+        root "$PWD/src";
+        # The build's output and intermediate files are not the site's to serve.
+        location ~ ^/(bin|obj)/ {
+            return 404;
+        }
         location / {
             include /etc/nginx/fastcgi_params;
             fastcgi_param SCRIPT_FILENAME \$document_root\$fastcgi_script_name;

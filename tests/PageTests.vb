@@ -53,6 +53,7 @@ Public Class PageTests
                         "                top.frames['shell_frame'].refreshPasswordsGrid('');" & vbCrLf & "            " &
                         resource.Substring(1932) & "</head>", html)
         Assert.DoesNotContain("refreshHomePageGrids", html)
+        Assert.Equal(HttpStatusCode.NotFound, Client.GetAsync(Site.BaseUrl & "/bin/App.dll").Result.StatusCode)
     End Sub
 
     <Fact>
