@@ -12,7 +12,7 @@ Namespace Passwordstate
             Dim Cookies As String = Context.Request.Headers("Cookie")
 
             If Context.Session.IsNewSession AndAlso Cookies IsNot Nothing AndAlso Cookies.Contains(CookieName & "=") Then
-                Context.Session("FunctionCall") = "Page = " & PagePath & ", Method = " & MethodInfo.GetCurrentMethod.Name.ToString
+                Context.Session("FunctionCall") = "Page = " & PagePath & ", Method = " & MethodInfo.GetCurrentMethod.Name
                 Context.Response.Redirect("/error/sessionexpired.aspx")
             End If
         End Sub

@@ -34,7 +34,7 @@ Public Class passwords_shared_provideaccessreason2
         dt = Password.QueryPassword(Params)
 
         If dt.Rows.Count = 0 Then
-            HttpContext.Current.Session("FunctionCall") = "Page = " & Page.Request.Url.AbsolutePath & ", Method = " & MethodInfo.GetCurrentMethod.Name.ToString
+            HttpContext.Current.Session("FunctionCall") = "Page = " & Page.Request.Url.AbsolutePath & ", Method = " & MethodInfo.GetCurrentMethod.Name
             ' False lets the method carry on, so dt.Dispose still runs.
             Response.Redirect("/error/recordnotfound.aspx", False)
         Else

@@ -37,16 +37,15 @@ Namespace ASP
             Me.AppRelativeVirtualPath = "~/passwords/shared/provideaccessreason2.aspx"
             If Not __initialized Then
                 __stringResource = Me.ReadStringResource()
-                ' dependencies(1) declares two elements, indexes 0 and 1: the markup file and its
-                ' code-behind file.
+                ' The markup file and its code-behind file.
                 Dim dependencies(1) As String
                 dependencies(0) = "~/passwords/shared/provideaccessreason2.aspx"
                 dependencies(1) = "~/passwords/shared/provideaccessreason2.aspx.vb"
                 __fileDependencies = Me.GetWrappedFileDependencies(dependencies)
                 __initialized = True
             End If
-            ' ScriptTimeout is in seconds, so 30000000 s is about 347 days (30000000 / 86400 ≈
-            ' 347.2). ASP.NET applies it only when compilation debug is off.
+            ' ScriptTimeout is in seconds, about 347 days here. ASP.NET applies it only when
+            ' compilation debug is off.
             Me.Server.ScriptTimeout = 30000000
         End Sub
 
@@ -193,8 +192,7 @@ Namespace ASP
             Me.__PageInspector_EndRenderTracing(New Object() {__w})
             Me.__PageInspector_BeginRenderTracing(New Object() {__w, pagePath, 1530, 1932, True})
             ' Writes the string resource from offset 0 with length 1932. The slice after the
-            ' branch starts at 1932, so the two ranges must stay adjacent: 0 + 1932 = 1932, then
-            ' 1932 + 403 = 2335.
+            ' branch starts at 1932, so the two ranges must stay adjacent.
             Me.WriteUTF8ResourceString(__w, 0, 1932, True)
             Me.__PageInspector_EndRenderTracing(New Object() {__w})
             Me.__PageInspector_BeginRenderTracing(New Object() {__w, pagePath, 3462, 62, False})
@@ -355,8 +353,7 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Sub __BuildControl__control14(__ctrl As Telerik.Web.UI.RadTabCollection)
-            Dim tab As Telerik.Web.UI.RadTab = Me.__BuildControl__control15()
-            __ctrl.Add(tab)
+            __ctrl.Add(Me.__BuildControl__control15())
         End Sub
 
         <DebuggerNonUserCode()>
