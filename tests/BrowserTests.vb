@@ -1,5 +1,5 @@
 ''' <summary>
-''' The page's client-side jobs, in headless Chromium. The popup runs the way the site opens it: in
+''' The page's client-side behaviour, in headless Chromium. The popup runs the way the site opens it: in
 ''' a frame beside a frame named shell_frame, whose refresh functions record their calls, in a shell
 ''' that the test writes into a page of the site's own origin.
 ''' </summary>

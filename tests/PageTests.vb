@@ -1,4 +1,4 @@
-''' <summary>The page's server-side jobs, over HTTP against the site as start.sh serves it.</summary>
+''' <summary>The page's server-side behaviour, over HTTP against the site as start.sh serves it.</summary>
 <Collection("Site")>
 Public Class PageTests
     Private ReadOnly Site As SiteFixture
